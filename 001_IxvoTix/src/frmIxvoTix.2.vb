@@ -1,0 +1,4 @@
+Partial Public Class frmIxvoTix
+    Inherits System.Windows.Forms.Form
+
+End Class
