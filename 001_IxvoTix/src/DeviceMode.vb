@@ -17,6 +17,17 @@ Public Structure Point
 End Structure
 
 <Serializable()> _
+Public Structure DEVMODE
+    Dim dmDeviceName As String
+    Dim dmOrientation As Short
+    Dim dmPaperSize As Short
+    Dim dmScale As Short
+    Dim dmCopies As Short
+    Dim dmColor As Short
+    Dim dmCollate As Short
+End Structure
+
+<Serializable()> _
 Public Structure PRIVATEDEVMODE
     Dim dwPrivDATA As UInteger
     Dim dwFlags As UInteger

@@ -182,7 +182,7 @@ Public Class clsIxvoTix
                 myt.pnlTonerY.Visible = False
                 ' The black panel is moved half its own size right of and below the cyan panel.
                 ' For example, cyan at (10,20) and black 80x40 gives (50,40).
-                myt.pnlTonerBK.Location = New Point(myt.pnlTonerC.Location.X + Int(myt.pnlTonerBK.Size.Width / 2), myt.pnlTonerC.Location.Y + Int(myt.pnlTonerBK.Size.Height / 2))
+                myt.pnlTonerBK.Location = New System.Drawing.Point(myt.pnlTonerC.Location.X + Int(myt.pnlTonerBK.Size.Width / 2), myt.pnlTonerC.Location.Y + Int(myt.pnlTonerBK.Size.Height / 2))
             Else
                 myt.tabColorOptions.Visible = True
 
@@ -365,6 +365,7 @@ Public Class clsIxvoTix
         Try
             myt.ShowDialog()
             ShowForm = myt.Ret
+            gResult = ShowForm
 
             ' After the dialog closes, kdInfo is replaced by whatever gkdInfo holds, so gkdInfo is
             ' where the dialog's result lives.
@@ -484,6 +485,7 @@ Public Class clsIxvoTix
         Try
             myt.ShowDialog()
             ShowAcctForm = myt.Ret
+            gResult = ShowAcctForm
 
             kdInfo = gkdInfo
 
@@ -699,12 +701,20 @@ Public Class clsIxvoTix
         ' Uses a fixed file name in Temp, not the per-address file used by ShowForm and
         ' GetResults.
         myXMLFile = System.Environment.GetEnvironmentVariable("Temp") & "\MyKIPdriverUI.dat"
-        ReadStructureF(kdInfo, myXMLFile)
+        Return ReadStructureF(kdInfo, myXMLFile)
 
     End Function
 
     Public Function ReadStructureF(ByRef kdInfo As dorrelorDriverInfo, ByRef myXMLFile As String) As Boolean
-        Return False
+        Try
+            Using reader As New StreamReader(myXMLFile)
+                kdInfo = CType(New Xml.Serialization.XmlSerializer(GetType(dorrelorDriverInfo)).Deserialize(reader), dorrelorDriverInfo)
+            End Using
+            Return True
+        Catch ex As Exception
+            TraceWriteError("Error in ReadStructureF", ex)
+            Return False
+        End Try
     End Function
 
     '*************************************************************************************' 
@@ -718,7 +728,13 @@ Public Class clsIxvoTix
 
     End Sub
     Public Sub SaveStructureF(ByRef kdInfo As dorrelorDriverInfo, ByRef myXMLFile As String)
-
+        Try
+            Using writer As New StreamWriter(myXMLFile)
+                Call New Xml.Serialization.XmlSerializer(GetType(dorrelorDriverInfo)).Serialize(writer, kdInfo)
+            End Using
+        Catch ex As Exception
+            TraceWriteError("Error in SaveStructureF", ex)
+        End Try
     End Sub
 
     '*************************************************************************************' 

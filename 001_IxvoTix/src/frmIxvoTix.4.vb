@@ -5,7 +5,7 @@ Partial Public Class frmIxvoTix
     Private Sub frmIxvoTix_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim tp As TabPage
-        Dim pt As Point
+        Dim pt As System.Drawing.Point
 
         TraceWriteLine("Enter frmIxvoTix_Load")
 
@@ -82,7 +82,7 @@ Partial Public Class frmIxvoTix
             lblBrightness.Text = GetString("str213")
             lblColorAdjustment.Text = GetString("str213")
             ' Both panels are placed at the same point, so they overlap inside the colour tab.
-            pnlSimple.Location = New Point(5, 73)
+            pnlSimple.Location = New System.Drawing.Point(5, 73)
             pnlAdvanced.Location = pnlSimple.Location
         End If
 
