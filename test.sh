@@ -20,7 +20,6 @@ for tests in 001_IxvoTix/tests/bin/Debug/net48/IxvoTix.Tests.dll 002_WPD/tests/b
     sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' | tail -n 1)
   if [ -z "${total:-}" ]; then failed=$((failed + 1)); status=1; continue; fi
   passed=$((passed + total - errors - fails - skipped)); failed=$((failed + errors + fails))
-  total=""
 done
 echo "$passed passed, $failed failed"
 exit $status
