@@ -56,6 +56,9 @@ Public Class clsIxvoTix
         ' The window that receives the close message posted after the dialog ends.
         gkipHandle = dorrelorHandle
 
+        ' The form is filled from the driver info the caller passes.
+        kdInfo = lkdInfo
+
         ShowForm = 0
 
         Try
@@ -367,9 +370,10 @@ Public Class clsIxvoTix
             ShowForm = myt.Ret
             gResult = ShowForm
 
-            ' After the dialog closes, kdInfo is replaced by whatever gkdInfo holds, so gkdInfo is
-            ' where the dialog's result lives.
+            ' After the dialog closes, kdInfo and the caller's lkdInfo are replaced by whatever
+            ' gkdInfo holds, so gkdInfo is where the dialog's result lives.
             kdInfo = gkdInfo
+            lkdInfo = kdInfo
 
             ' The form is disposed and dropped here, so each instance shows one dialog only. After
             ' this, Handle and a second ShowForm or ShowAcctForm call have no form to use.
@@ -453,6 +457,7 @@ Public Class clsIxvoTix
 
         gResult = 0 'set it to cancel
 
+        kdInfo = lkdInfo
 
         ShowAcctForm = 0
 
@@ -488,6 +493,7 @@ Public Class clsIxvoTix
             gResult = ShowAcctForm
 
             kdInfo = gkdInfo
+            lkdInfo = kdInfo
 
             myt.Dispose()
             myt = Nothing

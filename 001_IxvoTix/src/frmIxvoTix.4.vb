@@ -349,7 +349,8 @@ Partial Public Class frmIxvoTix
                     gkdInfo.dm.dmDorrelor.dorrelorFolderName = gkdInfo.ai.folderPresets(0)
                 End If
 
-                If gkdInfo.dm.dmDorrelor.dorrelorOutputFeeder > 1 Then
+                ' 0 means no output feeder choice: ShowForm hides the group then.
+                If gkdInfo.dm.dmDorrelor.dorrelorOutputFeeder > 0 Then
                     ' Rear is stored as 1, and front (or neither button) as 2.
                     If rbOutputRear.Checked Then
                         gkdInfo.dm.dmDorrelor.dorrelorOutputFeeder = 1 ' location for output speed
@@ -405,7 +406,13 @@ Partial Public Class frmIxvoTix
         ' The refresh runs on the UI thread. Both buttons stay off until goRefreshStatus returns.
         btnRefresh.Enabled = False
         btnInstallRequest.Enabled = False
-        goRefreshStatus()
+        Try
+            goRefreshStatus()
+        Catch ex As Exception
+            ' A reply field that does not convert shows as an invalid reply, like a short one.
+            TraceWriteError("Error in btnRefresh", ex)
+            tbRollInfo.Text = "INVALID"
+        End Try
         btnInstallRequest.Enabled = True
         btnRefresh.Enabled = True
         TraceWriteLine("Leave btnRefresh")
@@ -440,7 +447,7 @@ Partial Public Class frmIxvoTix
             lpPS.Roll4 = strArray(8)
             lpPS.Roll5 = strArray(9)
             ' Fields 10 to 13 go through CType to Byte, so a non-numeric field or one outside 0 to
-            ' 255 throws here and the handler does not catch it.
+            ' 255 throws here and btnRefresh_Click shows the reply as INVALID.
             lpPS.Roll1Remain = CType(strArray(10), Byte)
             lpPS.Roll2Remain = CType(strArray(11), Byte)
             lpPS.Roll3Remain = CType(strArray(12), Byte)

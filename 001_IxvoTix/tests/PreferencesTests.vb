@@ -2,8 +2,10 @@ Public Class PreferencesTests
 
     <Fact>
     Public Sub OkWritesTheChoicesBackAndReturns1()
-        Dim ui As New clsIxvoTix With {.kdInfo = Sample()}
-        Dim ret As Integer = Drive(Of frmIxvoTix)(Function() ui.ShowForm(ui.kdInfo, IntPtr.Zero),
+        Dim info As dorrelorDriverInfo = Sample()
+        info.dm.dmDorrelor.dorrelorOutputFeeder = 1
+        Dim ui As New clsIxvoTix
+        Dim ret As Integer = Drive(Of frmIxvoTix)(Function() ui.ShowForm(info, IntPtr.Zero),
             Sub(f)
                 Assert.Equal("Wide Format Printer - Printing Preferences", f.Text)
                 Assert.Equal("A3", f.cboPaperSize.Text)
@@ -21,13 +23,14 @@ Public Class PreferencesTests
                 f.cboHeaderSize.Text = "Large"
                 f.chkFolderEnabled.Checked = True
                 f.cboFolding.Text = "Fold 297"
-                f.rbOutputRear.Checked = True
+                Assert.True(f.rbOutputRear.Checked)
+                f.rbOutputFront.Checked = True
                 f.btnOK.PerformClick()
             End Sub)
 
         Assert.Equal(1, ret)
         Assert.Equal(1, ui.Result())
-        With ui.kdInfo.dm
+        With info.dm
             Assert.Equal(4S, .dmPublic.dmPaperSize)
             Assert.Equal(3S, .dmPublic.dmCopies)
             Assert.Equal(2S, .dmPublic.dmOrientation)
@@ -38,7 +41,7 @@ Public Class PreferencesTests
             Assert.Equal("CONFIDENTIAL", .dmDorrelor.dorrelorStampName)
             Assert.Equal("Large", .dmDorrelor.dorrelorBannerSize)
             Assert.Equal("Fold 297", .dmDorrelor.dorrelorFolderName)
-            Assert.Equal(1, .dmDorrelor.dorrelorOutputFeeder)
+            Assert.Equal(2, .dmDorrelor.dorrelorOutputFeeder)
             Assert.Equal("alice", .dmDorrelor.dorrelorRequester)
         End With
     End Sub
@@ -78,8 +81,9 @@ Public Class PreferencesTests
 
     <Fact>
     Public Sub ShowAcctFormShowsOnlyTheAccountingTabAndWritesTheJobOwnerBack()
-        Dim ui As New clsIxvoTix With {.kdInfo = Sample()}
-        Dim ret As Integer = Drive(Of frmIxvoTix)(Function() ui.ShowAcctForm(ui.kdInfo),
+        Dim info As dorrelorDriverInfo = Sample()
+        Dim ui As New clsIxvoTix
+        Dim ret As Integer = Drive(Of frmIxvoTix)(Function() ui.ShowAcctForm(info),
             Sub(f)
                 Assert.Equal(1, f.tabMain.TabCount)
                 Assert.Same(f.tabAccounting, f.tabMain.TabPages(0))
@@ -93,9 +97,9 @@ Public Class PreferencesTests
 
         Assert.Equal(1, ret)
         Assert.Equal(1, ui.Result())
-        Assert.Equal("Gamma", ui.kdInfo.dm.dmDorrelor.dorrelorDistribution)
-        Assert.Equal("Elevation", ui.kdInfo.dm.dmDorrelor.dorrelorDescription)
-        Assert.Equal(1S, ui.kdInfo.dm.dmPublic.dmPaperSize)
+        Assert.Equal("Gamma", info.dm.dmDorrelor.dorrelorDistribution)
+        Assert.Equal("Elevation", info.dm.dmDorrelor.dorrelorDescription)
+        Assert.Equal(1S, info.dm.dmPublic.dmPaperSize)
     End Sub
 
     <Fact>

@@ -26,11 +26,12 @@ Public Class StatusTests
     End Function
 
     <Fact>
-    Public Sub RefreshShowsThePrintersReplyAndAShortReplyShowsInvalid()
+    Public Sub RefreshShowsThePrintersReplyAndAShortOrUnreadableReplyShowsInvalid()
         Dim requests As New List(Of String)
         Dim ui As New clsIxvoTix With {.kdInfo = Sample()}
         ui.kdInfo.dm.dmDorrelor.dorrelorIPPort = Printer(requests,
-            "Film;Bond;;;;42;24;0;-1;;1;4;0;0;4;255;255;255;Meter: 99 m2;;2.0.2;;0", "short;reply")
+            "Film;Bond;;;;42;24;0;-1;;1;4;0;0;4;255;255;255;Meter: 99 m2;;2.0.2;;0", "short;reply",
+            "Film;Bond;;;;42;24;0;-1;;full;4;0;0;4;255;255;255;Meter: 99 m2;;2.0.2;;0")
         Drive(Of frmIxvoTix)(Function() ui.ShowForm(ui.kdInfo, IntPtr.Zero),
             Sub(f)
                 f.tabMain.SelectedTab = f.tabPrinterStatus
@@ -52,6 +53,11 @@ Public Class StatusTests
                 Assert.Equal("INVALID", f.tbRollInfo.Text)
                 Assert.False(f.grpLoadedConsumables.Visible)
                 Assert.False(f.grpPrinterMeters.Visible)
+
+                f.tbRollInfo.Text = ""
+                f.btnRefresh.PerformClick()
+                Assert.Equal("INVALID", f.tbRollInfo.Text)
+                Assert.True(f.btnRefresh.Enabled)
                 f.btnCancel.PerformClick()
             End Sub)
     End Sub
