@@ -96,8 +96,8 @@ Public Class frmChangeFormSize
     End Sub
 
     ''' <summary>
-    ''' result is the only outcome the caller reads; it stays 0 when the dialog closes any other
-    ''' way.
+    ''' result 1 tells the caller to read the edited values back from the text boxes; it stays 0
+    ''' when the dialog closes any other way.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         result = 1
@@ -242,9 +242,12 @@ Public Class frmChangeFormSize
         Dim t2 As Integer
         ' The new scale is the smaller of the two scaled-to-base ratios, each rounded to a whole
         ' percent. For example, 4.25/8.50 gives 50 and 5.60/11.00 gives 51, so the scale is 50.
-        t1 = CInt(Val(txtSSShortEdgeIn.Text) / Val(txtShortEdgeIn.Text) * 100) ' partial scale
-        t2 = CInt(Val(txtSSLongEdgeIn.Text) / Val(txtLongEdgeIn.Text) * 100) ' partial scale
-        lScale = Math.Min(t1, t2) ' full scale
+        ' A base edge of 0 gives no ratio, so the scale then stays as it was.
+        If Val(txtShortEdgeIn.Text) <> 0 And Val(txtLongEdgeIn.Text) <> 0 Then
+            t1 = CInt(Val(txtSSShortEdgeIn.Text) / Val(txtShortEdgeIn.Text) * 100) ' partial scale
+            t2 = CInt(Val(txtSSLongEdgeIn.Text) / Val(txtLongEdgeIn.Text) * 100) ' partial scale
+            lScale = Math.Min(t1, t2) ' full scale
+        End If
         ' Only the edited scaled edge takes the typed value. The other scaled edge keeps its
         ' previous value and is not recomputed from the new scale.
         lSShortEdge = Val(txtSSShortEdgeIn.Text) * 25400
@@ -259,9 +262,11 @@ Public Class frmChangeFormSize
         If bFormLoading Then Exit Sub
         Dim t1 As Integer
         Dim t2 As Integer
-        t1 = CInt(Val(txtSSShortEdgeIn.Text) / Val(txtShortEdgeIn.Text) * 100) ' partial scale
-        t2 = CInt(Val(txtSSLongEdgeIn.Text) / Val(txtLongEdgeIn.Text) * 100) ' partial scale
-        lScale = Math.Min(t1, t2) ' full scale
+        If Val(txtShortEdgeIn.Text) <> 0 And Val(txtLongEdgeIn.Text) <> 0 Then
+            t1 = CInt(Val(txtSSShortEdgeIn.Text) / Val(txtShortEdgeIn.Text) * 100) ' partial scale
+            t2 = CInt(Val(txtSSLongEdgeIn.Text) / Val(txtLongEdgeIn.Text) * 100) ' partial scale
+            lScale = Math.Min(t1, t2) ' full scale
+        End If
         ' Same rule as the short edge: only the long scaled edge takes the typed value.
         lSLongEdge = Val(txtSSLongEdgeIn.Text) * 25400
         ShowValues(7)
@@ -277,9 +282,11 @@ Public Class frmChangeFormSize
         Dim t1 As Integer
         Dim t2 As Integer
         ' Same ratio rule as the inch boxes, read from the millimetre boxes.
-        t1 = CInt(Val(txtSSShortEdgeMM.Text) / Val(txtShortEdgeMM.Text) * 100) ' partial scale
-        t2 = CInt(Val(txtSSLongEdgeMM.Text) / Val(txtLongEdgeMM.Text) * 100) ' partial scale
-        lScale = Math.Min(t1, t2) ' full scale
+        If Val(txtShortEdgeMM.Text) <> 0 And Val(txtLongEdgeMM.Text) <> 0 Then
+            t1 = CInt(Val(txtSSShortEdgeMM.Text) / Val(txtShortEdgeMM.Text) * 100) ' partial scale
+            t2 = CInt(Val(txtSSLongEdgeMM.Text) / Val(txtLongEdgeMM.Text) * 100) ' partial scale
+            lScale = Math.Min(t1, t2) ' full scale
+        End If
         lSShortEdge = Val(txtSSShortEdgeMM.Text) * 1000
         ShowValues(8)
 
@@ -293,9 +300,11 @@ Public Class frmChangeFormSize
         If bFormLoading Then Exit Sub
         Dim t1 As Integer
         Dim t2 As Integer
-        t1 = CInt(Val(txtSSShortEdgeMM.Text) / Val(txtShortEdgeMM.Text) * 100) ' partial scale
-        t2 = CInt(Val(txtSSLongEdgeMM.Text) / Val(txtLongEdgeMM.Text) * 100) ' partial scale
-        lScale = Math.Min(t1, t2) ' full scale
+        If Val(txtShortEdgeMM.Text) <> 0 And Val(txtLongEdgeMM.Text) <> 0 Then
+            t1 = CInt(Val(txtSSShortEdgeMM.Text) / Val(txtShortEdgeMM.Text) * 100) ' partial scale
+            t2 = CInt(Val(txtSSLongEdgeMM.Text) / Val(txtLongEdgeMM.Text) * 100) ' partial scale
+            lScale = Math.Min(t1, t2) ' full scale
+        End If
         ' Millimetres are stored times 1000, so 107.95 becomes 107950.
         lSLongEdge = Val(txtSSLongEdgeMM.Text) * 1000
         ShowValues(9)

@@ -154,15 +154,18 @@ Partial Public Class frmIxvoTix
             Exit Sub
         End If
         Dim ftPP As Font = New Font(tbRollInfo.Font.FontFamily, tbRollInfo.Font.Size)
+        Dim grRI As Graphics = tbRollInfo.CreateGraphics()
         Dim clientSize As Size
         Dim proposedSize As Size
         Dim strTemp As String
         Dim Cliffs As Integer = CInt(tbRollInfo.ClientSize.Height / 2)
         clientSize = New Size(tbRollInfo.ClientSize.Width, Integer.MaxValue)
-        proposedSize = TextRenderer.MeasureText(tbRollInfo.CreateGraphics(), strRI, ftPP, clientSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
+        proposedSize = TextRenderer.MeasureText(grRI, strRI, ftPP, clientSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
         Cliffs = proposedSize.Height
         strTemp = strRI & strNext
-        proposedSize = TextRenderer.MeasureText(tbRollInfo.CreateGraphics(), strTemp, ftPP, clientSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
+        proposedSize = TextRenderer.MeasureText(grRI, strTemp, ftPP, clientSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
+        grRI.Dispose()
+        ftPP.Dispose()
         If proposedSize.Height > Cliffs Then
             strRI &= vbCrLf & strNext.TrimStart
         Else
@@ -437,7 +440,9 @@ Partial Public Class frmIxvoTix
             .iScale = nudPaperScaling.Value
             .ShowDialog()
             If .result = 1 Then
-                nudPaperScaling.Value = .txtScalePercent.Text
+                ' As in the number box itself, a scale outside its range is taken as the nearest end,
+                ' so 0 or an empty box gives 1.
+                nudPaperScaling.Value = Math.Min(Math.Max(CDec(Val(.txtScalePercent.Text)), nudPaperScaling.Minimum), nudPaperScaling.Maximum)
                 If bDORRELORCustomPaperSize() Then
                     DorrelorFormSize(csel).xval = Val(.txtShortEdgeMM.Text) * 1000
                     DorrelorFormSize(csel).yval = Val(.txtLongEdgeMM.Text) * 1000
@@ -531,6 +536,7 @@ Partial Public Class frmIxvoTix
                     End If
             End Select
         Catch ex As Exception
+            TraceWriteError("Error in WndProc", ex)
         End Try
     End Sub
 

@@ -32,4 +32,24 @@ Public Class PaperSizeTests
         Assert.Equal(1219200.0, ui.kdInfo.dmi.dorrelorFormsSizes(6).yval)
     End Sub
 
+    <Fact>
+    Public Sub AnEmptyEdgeKeepsTheScaleAndAScaleOf0Gives1()
+        Dim ui As New clsIxvoTix With {.kdInfo = Sample()}
+        Drive(Of frmIxvoTix)(Function() ui.ShowForm(ui.kdInfo, IntPtr.Zero),
+            Sub(f)
+                f.cboPaperSize.SelectedIndex = 6
+                WhenShown(Of frmChangeFormSize)(
+                    Sub(size)
+                        size.txtShortEdgeIn.Text = ""
+                        size.txtSSShortEdgeIn.Text = "10"
+                        Assert.Equal("100", size.txtScalePercent.Text)
+                        size.txtScalePercent.Text = "0"
+                        size.btnOK.PerformClick()
+                    End Sub)
+                f.btnShowScale.PerformClick()
+                Assert.Equal(1D, f.nudPaperScaling.Value)
+                f.btnCancel.PerformClick()
+            End Sub)
+    End Sub
+
 End Class
