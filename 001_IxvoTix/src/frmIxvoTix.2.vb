@@ -1,4 +1,0 @@
-Partial Public Class frmIxvoTix
-    Inherits System.Windows.Forms.Form
-
-End Class
