@@ -4,7 +4,7 @@ Imports System.Drawing
 Imports System.Windows.Forms
 Public Class clsIxvoTix
 
-    Private myt As frmIxvoTix 'main form to be displayed
+    Private mainForm As frmIxvoTix 'main form to be displayed
 
     Private gResult As Integer
 
@@ -13,7 +13,7 @@ Public Class clsIxvoTix
     'The properties is read-only by other apps.
     Public ReadOnly Property Handle() As IntPtr
         Get
-            Return myt.Handle
+            Return mainForm.Handle
         End Get
     End Property
 
@@ -67,106 +67,106 @@ Public Class clsIxvoTix
             ' address string to find it.
             Dim sFileName As String = Environment.ExpandEnvironmentVariables("%TEMP%\gds_ip_" & kdInfo.dm.dmDorrelor.dorrelorIPAddress.Replace(".", "_") & ".txt")
             CurLang = FindLanguageID()
-            ClearForm(myt)
+            ClearForm(mainForm)
             ' Refresh is allowed only when the port monitor flag is nonzero.
             If kdInfo.dm.dmDorrelor.isDorrelorPortMonitor = 0 Then
-                myt.btnRefresh.Enabled = False
+                mainForm.btnRefresh.Enabled = False
             Else
-                myt.btnRefresh.Enabled = True
+                mainForm.btnRefresh.Enabled = True
             End If
 
             gkdInfo = kdInfo
 
             SaveStructureF(gkdInfo, sFileName)
 
-            myt.Text = kdInfo.dm.dmPublic.dmDeviceName & " - " & GetString("str300")
+            mainForm.Text = kdInfo.dm.dmPublic.dmDeviceName & " - " & GetString("str300")
 
             ' A failure loading paper or form sizes is logged here, so the rest of the form is
             ' still filled.
             Try
-                LoadCombo(myt.cboPaperSize, kdInfo.dmi.dorrelorForms)      'fill paper sizes combo box
-                SelectDropDown(myt.cboPaperSize, kdInfo.dm.dmPublic.dmPaperSize)
+                LoadCombo(mainForm.cboPaperSize, kdInfo.dmi.dorrelorForms)      'fill paper sizes combo box
+                SelectDropDown(mainForm.cboPaperSize, kdInfo.dm.dmPublic.dmPaperSize)
 
                 ' DorrelorFormSize gets the same upper bound as dorrelorFormsSizes, so each entry
                 ' matches the form name at the same index.
-                ReDim myt.DorrelorFormSize(kdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0))
+                ReDim mainForm.DorrelorFormSize(kdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0))
                 For ndx = 0 To kdInfo.dmi.dorrelorFormsSizes.GetUpperBound(0)
-                    myt.DorrelorFormSize(ndx).xval = kdInfo.dmi.dorrelorFormsSizes(ndx).xval
-                    myt.DorrelorFormSize(ndx).yval = kdInfo.dmi.dorrelorFormsSizes(ndx).yval
+                    mainForm.DorrelorFormSize(ndx).xval = kdInfo.dmi.dorrelorFormsSizes(ndx).xval
+                    mainForm.DorrelorFormSize(ndx).yval = kdInfo.dmi.dorrelorFormsSizes(ndx).yval
                 Next
             Catch ex As Exception
                 TraceWriteError("Error in ShowForm - loc=1", ex)
             End Try
 
-            LoadCombo(myt.cboMediaType, kdInfo.ps.customMedia)    'fill media types combo box
-            myt.cboMediaType.Text = kdInfo.dm.dmDorrelor.dorrelorMediaType
+            LoadCombo(mainForm.cboMediaType, kdInfo.ps.customMedia)    'fill media types combo box
+            mainForm.cboMediaType.Text = kdInfo.dm.dmDorrelor.dorrelorMediaType
 
             'fill scaling and orientation selection
-            myt.nudScaling.Value = kdInfo.dm.dmPublic.dmScale
+            mainForm.nudScaling.Value = kdInfo.dm.dmPublic.dmScale
 
-            myt.nudPaperScaling.Value = kdInfo.dm.dmDorrelor.dorrelorScale
+            mainForm.nudPaperScaling.Value = kdInfo.dm.dmDorrelor.dorrelorScale
 
             ' Orientation codes are 1 portrait, 2 landscape, 3 reverse portrait and 4 reverse
             ' landscape. Anything else falls back to portrait.
             Select Case kdInfo.dm.dmPublic.dmOrientation
                 Case 1
-                    myt.rbOrientationPortrait.Checked = True
+                    mainForm.rbOrientationPortrait.Checked = True
                 Case 2
-                    myt.rbOrientationLandScape.Checked = True  'set landscape orientation
+                    mainForm.rbOrientationLandScape.Checked = True  'set landscape orientation
                 Case 3
-                    myt.rbOrientationReversePortrait.Checked = True
+                    mainForm.rbOrientationReversePortrait.Checked = True
                 Case 4
-                    myt.rbOrientationReverseLandscape.Checked = True 'set landscape rotated 270 degrees
+                    mainForm.rbOrientationReverseLandscape.Checked = True 'set landscape rotated 270 degrees
                 Case Else
-                    myt.rbOrientationPortrait.Checked = True
+                    mainForm.rbOrientationPortrait.Checked = True
             End Select
 
             'fill media source selection
             If kdInfo.ps.DORRELORTrayInstalled = 1 Then
-                myt.rbMediaSourceTrayFeed.Visible = True 'True only if sheet feeder is attached
+                mainForm.rbMediaSourceTrayFeed.Visible = True 'True only if sheet feeder is attached
             Else
-                myt.rbMediaSourceTrayFeed.Visible = False
+                mainForm.rbMediaSourceTrayFeed.Visible = False
             End If
             If kdInfo.dm.dmDorrelor.dorrelorMediaSource = 0 Then
-                myt.rbMediaSourceSourceRoll.Checked = True
+                mainForm.rbMediaSourceSourceRoll.Checked = True
             ElseIf kdInfo.dm.dmDorrelor.dorrelorMediaSource = 1 Then
-                myt.rbMediaSourceSheetFeed.Checked = True
+                mainForm.rbMediaSourceSheetFeed.Checked = True
             Else
-                myt.rbMediaSourceTrayFeed.Checked = True
+                mainForm.rbMediaSourceTrayFeed.Checked = True
             End If
 
             'Load Alignment array
-            myt.cboAlignment.Items.Clear()
-            myt.cboAlignment.Items.Add(GetString("str340"))
-            myt.cboAlignment.Items.Add(GetString("str341"))
-            myt.cboAlignment.Items.Add(GetString("str342"))
+            mainForm.cboAlignment.Items.Clear()
+            mainForm.cboAlignment.Items.Add(GetString("str340"))
+            mainForm.cboAlignment.Items.Add(GetString("str341"))
+            mainForm.cboAlignment.Items.Add(GetString("str342"))
 
-            SelectDropDown(myt.cboAlignment, kdInfo.dm.dmDorrelor.dorrelorAlignment)
+            SelectDropDown(mainForm.cboAlignment, kdInfo.dm.dmDorrelor.dorrelorAlignment)
 
-            myt.nudCopies.Value = kdInfo.dm.dmPublic.dmCopies
+            mainForm.nudCopies.Value = kdInfo.dm.dmPublic.dmCopies
 
             If kdInfo.dm.dmPublic.dmCollate = 0 Then
-                myt.rbCollationOff.Checked = True
+                mainForm.rbCollationOff.Checked = True
             Else
-                myt.rbCollationOn.Checked = True
+                mainForm.rbCollationOn.Checked = True
             End If
 
             If kdInfo.dm.dmDorrelor.dorrelorReverseCollate = 0 Then
-                myt.rbPageOrderForward.Checked = True
+                mainForm.rbPageOrderForward.Checked = True
             Else
-                myt.rbPageOrderReverse.Checked = True
+                mainForm.rbPageOrderReverse.Checked = True
             End If
 
             If kdInfo.dm.dmDorrelor.dorrelorMirror = 0 Then
-                myt.rbMirroringOff.Checked = True
+                mainForm.rbMirroringOff.Checked = True
             Else
-                myt.rbMirroringOn.Checked = True
+                mainForm.rbMirroringOn.Checked = True
             End If
 
             If kdInfo.dm.dmDorrelor.dorrelorInvertColor = 0 Then
-                myt.rbInvertOff.Checked = True
+                mainForm.rbInvertOff.Checked = True
             Else
-                myt.rbInvertOn.Checked = True
+                mainForm.rbInvertOn.Checked = True
             End If
 
             ' Only dmColor 2 counts as color. Every other value takes the monochrome layout.
@@ -179,153 +179,153 @@ Public Class clsIxvoTix
             If Not bColor Then
                 ' Removes the third tab page by position, so this depends on the tab order of
                 ' frmIxvoTix.
-                myt.tabMain.TabPages.RemoveAt(2)
-                myt.pnlTonerC.Visible = False
-                myt.pnlTonerM.Visible = False
-                myt.pnlTonerY.Visible = False
+                mainForm.tabMain.TabPages.RemoveAt(2)
+                mainForm.pnlTonerC.Visible = False
+                mainForm.pnlTonerM.Visible = False
+                mainForm.pnlTonerY.Visible = False
                 ' The black panel is moved half its own size right of and below the cyan panel.
                 ' For example, cyan at (10,20) and black 80x40 gives (50,40).
-                myt.pnlTonerBK.Location = New System.Drawing.Point(myt.pnlTonerC.Location.X + Int(myt.pnlTonerBK.Size.Width / 2), myt.pnlTonerC.Location.Y + Int(myt.pnlTonerBK.Size.Height / 2))
+                mainForm.pnlTonerBK.Location = New System.Drawing.Point(mainForm.pnlTonerC.Location.X + Int(mainForm.pnlTonerBK.Size.Width / 2), mainForm.pnlTonerC.Location.Y + Int(mainForm.pnlTonerBK.Size.Height / 2))
             Else
-                myt.tabColorOptions.Visible = True
+                mainForm.tabColorOptions.Visible = True
 
                 If kdInfo.dm.dmDorrelor.dorrelorColorType = 0 Then
-                    myt.rbSimple.Checked = True
+                    mainForm.rbSimple.Checked = True
                 Else
-                    myt.rbAdvanced.Checked = True
+                    mainForm.rbAdvanced.Checked = True
                 End If
 
-                LoadCombo(myt.cboPrintQuality, kdInfo.ai.qualityLabels)
+                LoadCombo(mainForm.cboPrintQuality, kdInfo.ai.qualityLabels)
 
-                SelectDropDown(myt.cboPrintQuality, kdInfo.dm.dmDorrelor.dorrelorPrintQuality)
+                SelectDropDown(mainForm.cboPrintQuality, kdInfo.dm.dmDorrelor.dorrelorPrintQuality)
 
-                LoadCombo(myt.cboColorFilter, kdInfo.ai.filterLabels)
+                LoadCombo(mainForm.cboColorFilter, kdInfo.ai.filterLabels)
 
-                SelectDropDown(myt.cboColorFilter, kdInfo.ai.filterSelection)
-                LoadCombo(myt.cboPreset, kdInfo.ai.colorPresets)
+                SelectDropDown(mainForm.cboColorFilter, kdInfo.ai.filterSelection)
+                LoadCombo(mainForm.cboPreset, kdInfo.ai.colorPresets)
 
-                SelectDropDown(myt.cboPreset, kdInfo.dm.dmDorrelor.dorrelorColorPreset)
+                SelectDropDown(mainForm.cboPreset, kdInfo.dm.dmDorrelor.dorrelorColorPreset)
 
                 If kdInfo.dm.dmDorrelor.dorrelorBlackTrapping = 1 Then
-                    myt.chkBlackTrapping.Checked = True
+                    mainForm.chkBlackTrapping.Checked = True
                 Else
-                    myt.chkBlackTrapping.Checked = False
+                    mainForm.chkBlackTrapping.Checked = False
                 End If
 
                 If kdInfo.dm.dmDorrelor.dorrelorColorTrapping = 1 Then
-                    myt.chkColorTrapping.Checked = True
+                    mainForm.chkColorTrapping.Checked = True
                 Else
-                    myt.chkColorTrapping.Checked = False
+                    mainForm.chkColorTrapping.Checked = False
                 End If
 
-                myt.nudBrightness.Value = kdInfo.dm.dmDorrelor.dorrelorBrightness
+                mainForm.nudBrightness.Value = kdInfo.dm.dmDorrelor.dorrelorBrightness
 
-                myt.nudColorAdjustmentGR.Value = kdInfo.dm.dmDorrelor.dorrelorColorAdjust1
-                myt.nudColorAdjustmentBY.Value = kdInfo.dm.dmDorrelor.dorrelorColorAdjust2
+                mainForm.nudColorAdjustmentGR.Value = kdInfo.dm.dmDorrelor.dorrelorColorAdjust1
+                mainForm.nudColorAdjustmentBY.Value = kdInfo.dm.dmDorrelor.dorrelorColorAdjust2
 
             End If
-            LoadCombo(myt.cboStamp, kdInfo.ai.stamps)
-            If myt.cboStamp.Items.Count > 0 Then
-                myt.cboStamp.Items.RemoveAt(0)
+            LoadCombo(mainForm.cboStamp, kdInfo.ai.stamps)
+            If mainForm.cboStamp.Items.Count > 0 Then
+                mainForm.cboStamp.Items.RemoveAt(0)
             End If
             ' An empty or Nothing stamps array throws here and ends the fill through the outer
             ' Catch.
             If kdInfo.dm.dmDorrelor.dorrelorStampName = kdInfo.ai.stamps(0) Then
-                myt.chkStampEnable.Checked = False
-                myt.cboStamp.Enabled = False
-                myt.cboStamp.Text = ""
+                mainForm.chkStampEnable.Checked = False
+                mainForm.cboStamp.Enabled = False
+                mainForm.cboStamp.Text = ""
             Else
-                myt.chkStampEnable.Checked = True
-                myt.cboStamp.Enabled = True
-                myt.cboStamp.Text = kdInfo.dm.dmDorrelor.dorrelorStampName
+                mainForm.chkStampEnable.Checked = True
+                mainForm.cboStamp.Enabled = True
+                mainForm.cboStamp.Text = kdInfo.dm.dmDorrelor.dorrelorStampName
             End If
             ' When the saved stamp text matches no entry, the first remaining entry is selected.
-            If myt.cboStamp.SelectedIndex < 0 Then
-                SelectDropDown(myt.cboStamp, 0)
+            If mainForm.cboStamp.SelectedIndex < 0 Then
+                SelectDropDown(mainForm.cboStamp, 0)
             End If
 
-            myt.chkSeparatorJob.Checked = (kdInfo.dm.dmDorrelor.dorrelorJobSeparator = 1)
-            myt.chkSeparatorSet.Checked = (kdInfo.dm.dmDorrelor.dorrelorSetSeparator = 1)
+            mainForm.chkSeparatorJob.Checked = (kdInfo.dm.dmDorrelor.dorrelorJobSeparator = 1)
+            mainForm.chkSeparatorSet.Checked = (kdInfo.dm.dmDorrelor.dorrelorSetSeparator = 1)
 
             If kdInfo.dm.dmDorrelor.dorrelorBannerPos = 0 Then
-                myt.rbHeaderLead.Checked = True
+                mainForm.rbHeaderLead.Checked = True
             Else
-                myt.rbHeaderTrail.Checked = True
+                mainForm.rbHeaderTrail.Checked = True
             End If
 
             ' And does not short-circuit, so dorrelorBannerSizes must not be Nothing even for
             ' color printers. Headers are offered only for monochrome printers.
             If (kdInfo.dmi.dorrelorBannerSizes.Length > 0) And Not bColor Then
-                myt.grpHeader.Visible = True
-                LoadCombo(myt.cboHeaderSize, kdInfo.dmi.dorrelorBannerSizes)
-                HeaderDisabledText = myt.cboHeaderSize.Items(0)
+                mainForm.grpHeader.Visible = True
+                LoadCombo(mainForm.cboHeaderSize, kdInfo.dmi.dorrelorBannerSizes)
+                HeaderDisabledText = mainForm.cboHeaderSize.Items(0)
                 If kdInfo.dm.dmDorrelor.dorrelorBannerSize = HeaderDisabledText Then     'first item in combobox is used to "disable" the header option
-                    myt.chkHeaderEnable.Checked = False
-                    myt.cboHeaderSize.Text = ""
+                    mainForm.chkHeaderEnable.Checked = False
+                    mainForm.cboHeaderSize.Text = ""
                 Else
-                    myt.chkHeaderEnable.Checked = True
-                    myt.cboHeaderSize.Text = kdInfo.dm.dmDorrelor.dorrelorBannerSize
+                    mainForm.chkHeaderEnable.Checked = True
+                    mainForm.cboHeaderSize.Text = kdInfo.dm.dmDorrelor.dorrelorBannerSize
                 End If
-                If myt.cboHeaderSize.SelectedIndex < 0 Then
-                    SelectDropDown(myt.cboHeaderSize, 0)
+                If mainForm.cboHeaderSize.SelectedIndex < 0 Then
+                    SelectDropDown(mainForm.cboHeaderSize, 0)
                 End If
-                If myt.cboHeaderSize.Items.Count > 0 Then
-                    myt.cboHeaderSize.Items.RemoveAt(0)                  'remove first entry (used to disable the header option
+                If mainForm.cboHeaderSize.Items.Count > 0 Then
+                    mainForm.cboHeaderSize.Items.RemoveAt(0)                  'remove first entry (used to disable the header option
                 End If
                 ' Lead/trail position and size can only be changed while the header checkbox is
                 ' ticked.
-                myt.rbHeaderLead.Enabled = myt.chkHeaderEnable.Checked
-                myt.rbHeaderTrail.Enabled = myt.chkHeaderEnable.Checked
-                myt.cboHeaderSize.Enabled = myt.chkHeaderEnable.Checked
+                mainForm.rbHeaderLead.Enabled = mainForm.chkHeaderEnable.Checked
+                mainForm.rbHeaderTrail.Enabled = mainForm.chkHeaderEnable.Checked
+                mainForm.cboHeaderSize.Enabled = mainForm.chkHeaderEnable.Checked
 
             Else
-                myt.grpHeader.Visible = False
+                mainForm.grpHeader.Visible = False
             End If
 
             If bColor Then
-                myt.grpOutputFormat.Visible = False
+                mainForm.grpOutputFormat.Visible = False
             Else
-                myt.grpOutputFormat.Visible = True
+                mainForm.grpOutputFormat.Visible = True
                 If kdInfo.dm.dmDorrelor.dorrelorOutputFormat = 0 Then
-                    myt.rbOutputFormatKIPGL.Checked = True
+                    mainForm.rbOutputFormatKIPGL.Checked = True
                 Else
-                    myt.rbOutputFormatDORRELORScript.Checked = True
+                    mainForm.rbOutputFormatDORRELORScript.Checked = True
                 End If
             End If
 
-            LoadCombo(myt.cboFolding, kdInfo.ai.folderPresets)
+            LoadCombo(mainForm.cboFolding, kdInfo.ai.folderPresets)
             ' As with stamps, the first folder preset means folding off and is removed after
             ' selection.
             If kdInfo.dm.dmDorrelor.dorrelorFolderName = kdInfo.ai.folderPresets(0) Then
-                myt.chkFolderEnabled.Checked = False
-                myt.cboFolding.Enabled = False
+                mainForm.chkFolderEnabled.Checked = False
+                mainForm.cboFolding.Enabled = False
             Else
-                myt.chkFolderEnabled.Checked = True
-                myt.cboFolding.Text = kdInfo.dm.dmDorrelor.dorrelorFolderName
-                myt.cboFolding.Enabled = True
+                mainForm.chkFolderEnabled.Checked = True
+                mainForm.cboFolding.Text = kdInfo.dm.dmDorrelor.dorrelorFolderName
+                mainForm.cboFolding.Enabled = True
             End If
-            If myt.cboFolding.SelectedIndex < 0 Then
-                SelectDropDown(myt.cboFolding, 0)
+            If mainForm.cboFolding.SelectedIndex < 0 Then
+                SelectDropDown(mainForm.cboFolding, 0)
             End If
-            If myt.cboFolding.Items.Count > 0 Then
-                myt.cboFolding.Items.RemoveAt(0)
+            If mainForm.cboFolding.Items.Count > 0 Then
+                mainForm.cboFolding.Items.RemoveAt(0)
             End If
 
             ' 0 hides the output group, 1 selects rear, and any larger value selects front.
             If kdInfo.dm.dmDorrelor.dorrelorOutputFeeder > 0 Then
-                myt.grpOutputFeeder.Visible = True
+                mainForm.grpOutputFeeder.Visible = True
                 If kdInfo.dm.dmDorrelor.dorrelorOutputFeeder = 1 Then
-                    myt.rbOutputRear.Checked = True
+                    mainForm.rbOutputRear.Checked = True
                 Else
-                    myt.rbOutputFront.Checked = True
+                    mainForm.rbOutputFront.Checked = True
                 End If
             Else
-                myt.grpOutputFeeder.Visible = False 'feed not available
+                mainForm.grpOutputFeeder.Visible = False 'feed not available
             End If
 
-            InitAccountingTab(myt, kdInfo)
+            InitAccountingTab(mainForm, kdInfo)
 
-            myt.DisplayStatus(kdInfo.ps, kdInfo.dm.dmDorrelor.dorrelorIPAddress)
+            mainForm.DisplayStatus(kdInfo.ps, kdInfo.dm.dmDorrelor.dorrelorIPAddress)
 
             ' Printer status is copied field by field into myPS.
             myPS.ErrorName = kdInfo.ps.ErrorName
@@ -358,7 +358,7 @@ Public Class clsIxvoTix
             myPS.RollInfo = kdInfo.ps.RollInfo
             myPS.Version = kdInfo.ps.Version
 
-            myt.tbRollInfo.Visible = True
+            mainForm.tbRollInfo.Visible = True
 
 
         Catch ex As Exception
@@ -366,8 +366,8 @@ Public Class clsIxvoTix
         End Try
 
         Try
-            myt.ShowDialog()
-            ShowForm = myt.Ret
+            mainForm.ShowDialog()
+            ShowForm = mainForm.Ret
             gResult = ShowForm
 
             ' After the dialog closes, kdInfo and the caller's lkdInfo are replaced by whatever
@@ -377,8 +377,8 @@ Public Class clsIxvoTix
 
             ' The form is disposed and dropped here, so each instance shows one dialog only. After
             ' this, Handle and a second ShowForm or ShowAcctForm call have no form to use.
-            myt.Dispose()
-            myt = Nothing
+            mainForm.Dispose()
+            mainForm = Nothing
 
             ' Ret 0, 1 and 2 are posted to the calling window as IDCLOSE, IDOK and IDCANCEL. Any
             ' other value posts nothing. 1024 is WM_USER, so the caller must handle that message
@@ -463,40 +463,40 @@ Public Class clsIxvoTix
 
         Try
             CurLang = FindLanguageID()
-            ClearForm(myt)
+            ClearForm(mainForm)
 
             gkdInfo = kdInfo
 
             ' Pages are removed from the highest index down, so each removal leaves the lower
             ' indices in place. Only the page first at index 5, and any after 6, stay for the
             ' accounting dialog.
-            myt.tabMain.TabPages.RemoveAt(6)
-            myt.tabMain.TabPages.RemoveAt(4)
-            myt.tabMain.TabPages.RemoveAt(3)
-            myt.tabMain.TabPages.RemoveAt(2)
-            myt.tabMain.TabPages.RemoveAt(1)
-            myt.tabMain.TabPages.RemoveAt(0)
+            mainForm.tabMain.TabPages.RemoveAt(6)
+            mainForm.tabMain.TabPages.RemoveAt(4)
+            mainForm.tabMain.TabPages.RemoveAt(3)
+            mainForm.tabMain.TabPages.RemoveAt(2)
+            mainForm.tabMain.TabPages.RemoveAt(1)
+            mainForm.tabMain.TabPages.RemoveAt(0)
 
-            myt.Text = kdInfo.dm.dmPublic.dmDeviceName & " - " & GetString("str300")
+            mainForm.Text = kdInfo.dm.dmPublic.dmDeviceName & " - " & GetString("str300")
 
-            InitAccountingTab(myt, kdInfo)
+            InitAccountingTab(mainForm, kdInfo)
 
-            myt.tbRollInfo.Visible = False
+            mainForm.tbRollInfo.Visible = False
 
         Catch ex As Exception
             TraceWriteError("Error in ShowAcctForm1", ex)
         End Try
 
         Try
-            myt.ShowDialog()
-            ShowAcctForm = myt.Ret
+            mainForm.ShowDialog()
+            ShowAcctForm = mainForm.Ret
             gResult = ShowAcctForm
 
             kdInfo = gkdInfo
             lkdInfo = kdInfo
 
-            myt.Dispose()
-            myt = Nothing
+            mainForm.Dispose()
+            mainForm = Nothing
 
         Catch ex As Exception
             TraceWriteError("Error in ShowAcctForm2", ex)
@@ -510,10 +510,10 @@ Public Class clsIxvoTix
     ''' These are the values a control keeps when the settings do not set it, for example landscape,
     ''' collation on, 1 copy and 100 percent scaling.
     ''' </summary>
-    Private Sub ClearForm(ByVal myt As frmIxvoTix)
+    Private Sub ClearForm(ByVal mainForm As frmIxvoTix)
         TraceWriteLine("Enter ClearForm")
 
-        With myt
+        With mainForm
 
             .cboPaperSize.Items.Clear()
             .cboMediaType.Items.Clear()
@@ -601,97 +601,97 @@ Public Class clsIxvoTix
 
     End Sub
 
-    Private Sub InitAccountingTab(ByRef myt As frmIxvoTix, ByRef kdInfo As dorrelorDriverInfo)
+    Private Sub InitAccountingTab(ByRef mainForm As frmIxvoTix, ByRef kdInfo As dorrelorDriverInfo)
         ' Each failing statement is skipped and the next one runs, so one missing accounting field
         ' does not stop the rest of the tab from filling.
         On Error Resume Next
 
         TraceWriteLine("Enter InitAccountingTab")
 
-        myt.lblRequired.Visible = False   'hide the required label text
-        myt.pbRequired.Visible = False    'hide the red asterisk
-        myt.pbRequiredUser.Visible = False    'hide the red asterisk
-        myt.pbRequiredDesc.Visible = False    'hide the red asterisk
-        myt.pbRequiredDist.Visible = False    'hide the red asterisk
+        mainForm.lblRequired.Visible = False   'hide the required label text
+        mainForm.pbRequired.Visible = False    'hide the red asterisk
+        mainForm.pbRequiredUser.Visible = False    'hide the red asterisk
+        mainForm.pbRequiredDesc.Visible = False    'hide the red asterisk
+        mainForm.pbRequiredDist.Visible = False    'hide the red asterisk
 
         'Requestor
-        myt.lblJobOwnerUser.Text = kdInfo.ai.requester.EntryPrompt
+        mainForm.lblJobOwnerUser.Text = kdInfo.ai.requester.EntryPrompt
 
         'Distribution
-        myt.lblJobOwnerDist.Text = kdInfo.ai.distribution.EntryPrompt
+        mainForm.lblJobOwnerDist.Text = kdInfo.ai.distribution.EntryPrompt
 
         'description
-        myt.lblJobOwnerDesc.Text = kdInfo.ai.description.EntryPrompt
+        mainForm.lblJobOwnerDesc.Text = kdInfo.ai.description.EntryPrompt
 
         'Requestor
         If kdInfo.ai.requester.pulldown = 1 Then
             ' Pulldown 1 restricts the entry to the list and shows the find button. Otherwise the
             ' box takes free text.
-            myt.cboJobOwnerUser.DropDownStyle = ComboBoxStyle.DropDownList
+            mainForm.cboJobOwnerUser.DropDownStyle = ComboBoxStyle.DropDownList
         Else
-            myt.cboJobOwnerUser.DropDownStyle = ComboBoxStyle.Simple
+            mainForm.cboJobOwnerUser.DropDownStyle = ComboBoxStyle.Simple
         End If
         If kdInfo.ai.requester.pulldown = 1 Then
-            LoadCombo(myt.cboJobOwnerUser, kdInfo.ai.requester.Pulldowns)
-            myt.btnJobOwnerUserFind.Visible = True   'show button
+            LoadCombo(mainForm.cboJobOwnerUser, kdInfo.ai.requester.Pulldowns)
+            mainForm.btnJobOwnerUserFind.Visible = True   'show button
         Else
-            myt.btnJobOwnerUserFind.Visible = False
+            mainForm.btnJobOwnerUserFind.Visible = False
         End If
 
         'Requestor
         If kdInfo.ai.requester.required = 1 Then
             ' A required field shows the shared required label and gets a "* " prefix on its
             ' prompt.
-            myt.lblRequired.Visible = True
-            myt.lblJobOwnerUser.Text = "* " & myt.lblJobOwnerUser.Text
+            mainForm.lblRequired.Visible = True
+            mainForm.lblJobOwnerUser.Text = "* " & mainForm.lblJobOwnerUser.Text
         End If
 
         'Requestor
-        myt.cboJobOwnerUser.Text = Environment.ExpandEnvironmentVariables(kdInfo.dm.dmDorrelor.dorrelorRequester)
+        mainForm.cboJobOwnerUser.Text = Environment.ExpandEnvironmentVariables(kdInfo.dm.dmDorrelor.dorrelorRequester)
 
         'Distribution
         If kdInfo.ai.distribution.pulldown = 1 Then
-            myt.cboJobOwnerDist.DropDownStyle = ComboBoxStyle.DropDownList
+            mainForm.cboJobOwnerDist.DropDownStyle = ComboBoxStyle.DropDownList
         Else
-            myt.cboJobOwnerDist.DropDownStyle = ComboBoxStyle.Simple
+            mainForm.cboJobOwnerDist.DropDownStyle = ComboBoxStyle.Simple
         End If
         If kdInfo.ai.distribution.pulldown = 1 Then
-            LoadCombo(myt.cboJobOwnerDist, kdInfo.ai.distribution.Pulldowns)
-            myt.btnJobOwnerDistFind.Visible = True   'show button
+            LoadCombo(mainForm.cboJobOwnerDist, kdInfo.ai.distribution.Pulldowns)
+            mainForm.btnJobOwnerDistFind.Visible = True   'show button
         Else
-            myt.btnJobOwnerDistFind.Visible = False
+            mainForm.btnJobOwnerDistFind.Visible = False
         End If
 
         'Distribution
         If kdInfo.ai.distribution.required = 1 Then
-            myt.lblRequired.Visible = True
-            myt.lblJobOwnerDist.Text = "* " & myt.lblJobOwnerDist.Text
+            mainForm.lblRequired.Visible = True
+            mainForm.lblJobOwnerDist.Text = "* " & mainForm.lblJobOwnerDist.Text
         End If
 
         'Distribution
-        myt.cboJobOwnerDist.Text = Environment.ExpandEnvironmentVariables(kdInfo.dm.dmDorrelor.dorrelorDistribution)
+        mainForm.cboJobOwnerDist.Text = Environment.ExpandEnvironmentVariables(kdInfo.dm.dmDorrelor.dorrelorDistribution)
 
         'description
         If kdInfo.ai.description.pulldown = 1 Then
-            myt.cboJobOwnerDesc.DropDownStyle = ComboBoxStyle.DropDownList
+            mainForm.cboJobOwnerDesc.DropDownStyle = ComboBoxStyle.DropDownList
         Else
-            myt.cboJobOwnerDesc.DropDownStyle = ComboBoxStyle.Simple
+            mainForm.cboJobOwnerDesc.DropDownStyle = ComboBoxStyle.Simple
         End If
         If kdInfo.ai.description.pulldown = 1 Then
-            LoadCombo(myt.cboJobOwnerDesc, kdInfo.ai.description.Pulldowns)
-            myt.btnJobOwnerDescFind.Visible = True   'show button
+            LoadCombo(mainForm.cboJobOwnerDesc, kdInfo.ai.description.Pulldowns)
+            mainForm.btnJobOwnerDescFind.Visible = True   'show button
         Else
-            myt.btnJobOwnerDescFind.Visible = False
+            mainForm.btnJobOwnerDescFind.Visible = False
         End If
 
         'description
         If kdInfo.ai.description.required = 1 Then
-            myt.lblRequired.Visible = True
-            myt.lblJobOwnerDesc.Text = "* " & myt.lblJobOwnerDesc.Text
+            mainForm.lblRequired.Visible = True
+            mainForm.lblJobOwnerDesc.Text = "* " & mainForm.lblJobOwnerDesc.Text
         End If
 
         'description
-        myt.cboJobOwnerDesc.Text = Environment.ExpandEnvironmentVariables(kdInfo.dm.dmDorrelor.dorrelorDescription)
+        mainForm.cboJobOwnerDesc.Text = Environment.ExpandEnvironmentVariables(kdInfo.dm.dmDorrelor.dorrelorDescription)
 
         TraceWriteLine("Leave InitAccountingTab")
 
@@ -750,7 +750,7 @@ Public Class clsIxvoTix
         MyBase.New()
 
         ' The form is created here so Handle is valid straight after construction.
-        myt = New frmIxvoTix
+        mainForm = New frmIxvoTix
 
         TraceWriteLine("New instance of class clsIxvoTix.vb")
 

@@ -177,7 +177,7 @@ Public Class frmChangeFormSize
         e.Handled = restrictint(sender, e.KeyChar)
     End Sub
 
-    Private Sub txtShortEdegIn_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtShortEdgeIn.TextChanged
+    Private Sub txtShortEdgeIn_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtShortEdgeIn.TextChanged
         If bFormLoading Then Exit Sub
         ' Val reads the leading number and gives 0 for empty text, so clearing the box sets the
         ' edge to 0.

@@ -63,7 +63,7 @@ Partial Class frmIxvoTix
         Me.lblColorAdjustment = New System.Windows.Forms.Label
         Me.lblBrightness = New System.Windows.Forms.Label
         Me.pbColorAdjustmentGR = New System.Windows.Forms.PictureBox
-        Me.bpBightness = New System.Windows.Forms.PictureBox
+        Me.pbBrightness = New System.Windows.Forms.PictureBox
         Me.pbColorAdjustmentBY = New System.Windows.Forms.PictureBox
         Me.tbrBrightness = New System.Windows.Forms.TrackBar
         Me.tbrColorAdjustmentGR = New System.Windows.Forms.TrackBar
@@ -206,7 +206,7 @@ Partial Class frmIxvoTix
         CType(Me.nudColorAdjustmentGR, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nudBrightness, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pbColorAdjustmentGR, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.bpBightness, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pbBrightness, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pbColorAdjustmentBY, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbrBrightness, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tbrColorAdjustmentGR, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -801,7 +801,7 @@ Partial Class frmIxvoTix
         Me.pnlAdjustments.Controls.Add(Me.lblColorAdjustment)
         Me.pnlAdjustments.Controls.Add(Me.lblBrightness)
         Me.pnlAdjustments.Controls.Add(Me.pbColorAdjustmentGR)
-        Me.pnlAdjustments.Controls.Add(Me.bpBightness)
+        Me.pnlAdjustments.Controls.Add(Me.pbBrightness)
         Me.pnlAdjustments.Controls.Add(Me.pbColorAdjustmentBY)
         Me.pnlAdjustments.Controls.Add(Me.tbrBrightness)
         Me.pnlAdjustments.Controls.Add(Me.tbrColorAdjustmentGR)
@@ -869,16 +869,16 @@ Partial Class frmIxvoTix
         Me.pbColorAdjustmentGR.TabIndex = 10
         Me.pbColorAdjustmentGR.TabStop = False
         '
-        'bpBightness
+        'pbBrightness
         '
-        Me.bpBightness.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.bpBightness.Image = CType(resources.GetObject("bpBightness.Image"), System.Drawing.Image)
-        Me.bpBightness.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.bpBightness.Location = New System.Drawing.Point(132, 12)
-        Me.bpBightness.Name = "bpBightness"
-        Me.bpBightness.Size = New System.Drawing.Size(194, 8)
-        Me.bpBightness.TabIndex = 8
-        Me.bpBightness.TabStop = False
+        Me.pbBrightness.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pbBrightness.Image = CType(resources.GetObject("pbBrightness.Image"), System.Drawing.Image)
+        Me.pbBrightness.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.pbBrightness.Location = New System.Drawing.Point(132, 12)
+        Me.pbBrightness.Name = "pbBrightness"
+        Me.pbBrightness.Size = New System.Drawing.Size(194, 8)
+        Me.pbBrightness.TabIndex = 8
+        Me.pbBrightness.TabStop = False
         '
         'pbColorAdjustmentBY
         '
@@ -2103,7 +2103,7 @@ Partial Class frmIxvoTix
         CType(Me.nudColorAdjustmentGR, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nudBrightness, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pbColorAdjustmentGR, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.bpBightness, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pbBrightness, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pbColorAdjustmentBY, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbrBrightness, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbrColorAdjustmentGR, System.ComponentModel.ISupportInitialize).EndInit()

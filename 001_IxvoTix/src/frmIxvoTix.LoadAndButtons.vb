@@ -423,14 +423,12 @@ Partial Public Class frmIxvoTix
         TraceWriteLine("Enter goRefreshStatus")
 
         Dim lpPS As printerStatus = Nothing
-        ' This local Ret hides the form's Ret field, so refreshing status never changes the dialog
-        ' result that OK and Cancel set.
-        Dim Ret As String = ""
+        Dim strReply As String
 
-        Ret = RefreshStatus(gkdInfo.dm.dmPublic.dmDeviceName, gkdInfo.dm.dmDorrelor.dorrelorIPAddress, gkdInfo.dm.dmDorrelor.dorrelorIPPort, gkdInfo.dm.dmDorrelor.dorrelorUnique)
+        strReply = RefreshStatus(gkdInfo.dm.dmPublic.dmDeviceName, gkdInfo.dm.dmDorrelor.dorrelorIPAddress, gkdInfo.dm.dmDorrelor.dorrelorIPPort, gkdInfo.dm.dmDorrelor.dorrelorUnique)
 
         Dim strArray() As String   ' Array used to hold the returned general status
-        strArray = Split(Ret, ";")
+        strArray = Split(strReply, ";")
 
         ' The reply must split into at least 23 semicolon-separated fields (upper bound 22), e.g.
         ' "a;b;...;w" gives indexes 0 to 22. An empty reply splits to one element and lands in the

@@ -21,117 +21,117 @@ Partial Public Class frmIxvoTix
         SetRollText(GetString("str176"), ps.Roll3, ps.Roll3Media, ps.Roll3Remain, lblLoadedConsumeablesRoll3, 3)
         SetRollText(GetString("str177"), ps.Roll4, ps.Roll4Media, ps.Roll4Remain, lblLoadedConsumeablesRoll4, 4)
         SetRollText(GetString("str350"), ps.Roll5, ps.Roll5Media, 0, lblLoadedConsumeablesRoll5, 5)
-        Dim TonerM As String
+        Dim strToner As String
         lblPrinterMeters.Text = ps.PrinterMeter
         'display toner status
         Select Case ps.CyanTonerAmountRemaining
             Case 0
                 pbLoadedConsumeablesTonerC.Visible = True
                 pbLoadedConsumeablesTonerC.Image = My.Resources.TonerC_0
-                TonerM = GetString("str175") & " - 0%"
+                strToner = GetString("str175") & " - 0%"
             Case 1
                 pbLoadedConsumeablesTonerC.Visible = True
                 pbLoadedConsumeablesTonerC.Image = My.Resources.TonerC_1
-                TonerM = GetString("str175") & " - 25%"
+                strToner = GetString("str175") & " - 25%"
             Case 2
                 pbLoadedConsumeablesTonerC.Visible = True
                 pbLoadedConsumeablesTonerC.Image = My.Resources.TonerC_2
-                TonerM = GetString("str175") & " - 50%"
+                strToner = GetString("str175") & " - 50%"
             Case 3
                 pbLoadedConsumeablesTonerC.Visible = True
                 pbLoadedConsumeablesTonerC.Image = My.Resources.TonerC_3
-                TonerM = GetString("str175") & " - 75%"
+                strToner = GetString("str175") & " - 75%"
             Case 4
                 pbLoadedConsumeablesTonerC.Visible = True
                 pbLoadedConsumeablesTonerC.Image = My.Resources.TonerC_4
-                TonerM = GetString("str175") & " - 100%"
+                strToner = GetString("str175") & " - 100%"
             Case Else
                 pbLoadedConsumeablesTonerC.Visible = False
                 pbLoadedConsumeablesTonerC.Image = My.Resources.Toner_999
-                TonerM = ""
+                strToner = ""
         End Select
-        lblLoadedConsumeablesTonerC.Text = TonerM
+        lblLoadedConsumeablesTonerC.Text = strToner
         Select Case ps.MagentaTonerAmountRemaining
             Case 0
                 pbLoadedConsumeablesTonerM.Visible = True
                 pbLoadedConsumeablesTonerM.Image = My.Resources.TonerM_0
-                TonerM = GetString("str175") & " - 0%"
+                strToner = GetString("str175") & " - 0%"
             Case 1
                 pbLoadedConsumeablesTonerM.Visible = True
                 pbLoadedConsumeablesTonerM.Image = My.Resources.TonerM_1
-                TonerM = GetString("str175") & " - 25%"
+                strToner = GetString("str175") & " - 25%"
             Case 2
                 pbLoadedConsumeablesTonerM.Visible = True
                 pbLoadedConsumeablesTonerM.Image = My.Resources.TonerM_2
-                TonerM = GetString("str175") & " - 50%"
+                strToner = GetString("str175") & " - 50%"
             Case 3
                 pbLoadedConsumeablesTonerM.Visible = True
                 pbLoadedConsumeablesTonerM.Image = My.Resources.TonerM_3
-                TonerM = GetString("str175") & " - 75%"
+                strToner = GetString("str175") & " - 75%"
             Case 4
                 pbLoadedConsumeablesTonerM.Visible = True
                 pbLoadedConsumeablesTonerM.Image = My.Resources.TonerM_4
-                TonerM = GetString("str175") & " - 100%"
+                strToner = GetString("str175") & " - 100%"
             Case Else
                 pbLoadedConsumeablesTonerM.Visible = False
                 pbLoadedConsumeablesTonerM.Image = My.Resources.Toner_999
-                TonerM = ""
+                strToner = ""
         End Select
-        lblLoadedConsumeablesTonerM.Text = TonerM
+        lblLoadedConsumeablesTonerM.Text = strToner
         Select Case ps.YellowTonerAmountRemaining
             Case 0
                 pbLoadedConsumeablesTonerY.Visible = True
                 pbLoadedConsumeablesTonerY.Image = My.Resources.TonerY_0
-                TonerM = GetString("str175") & " - 0%"
+                strToner = GetString("str175") & " - 0%"
             Case 1
                 pbLoadedConsumeablesTonerY.Visible = True
                 pbLoadedConsumeablesTonerY.Image = My.Resources.TonerY_1
-                TonerM = GetString("str175") & " - 25%"
+                strToner = GetString("str175") & " - 25%"
             Case 2
                 pbLoadedConsumeablesTonerY.Visible = True
                 pbLoadedConsumeablesTonerY.Image = My.Resources.TonerY_2
-                TonerM = GetString("str175") & " - 50%"
+                strToner = GetString("str175") & " - 50%"
             Case 3
                 pbLoadedConsumeablesTonerY.Visible = True
                 pbLoadedConsumeablesTonerY.Image = My.Resources.TonerY_3
-                TonerM = GetString("str175") & " - 75%"
+                strToner = GetString("str175") & " - 75%"
             Case 4
                 pbLoadedConsumeablesTonerY.Visible = True
                 pbLoadedConsumeablesTonerY.Image = My.Resources.TonerY_4
-                TonerM = GetString("str175") & " - 100%"
+                strToner = GetString("str175") & " - 100%"
             Case Else
                 pbLoadedConsumeablesTonerY.Visible = False
                 pbLoadedConsumeablesTonerY.Image = My.Resources.Toner_999
-                TonerM = ""
+                strToner = ""
         End Select
-        lblLoadedConsumeablesTonerY.Text = TonerM
+        lblLoadedConsumeablesTonerY.Text = strToner
         Select Case ps.TonerAmountRemaining
             Case 0
                 pbLoadedConsumeablesTonerBK.Visible = True
                 pbLoadedConsumeablesTonerBK.Image = My.Resources.Toner_0
-                TonerM = GetString("str175") & " - 0%"
+                strToner = GetString("str175") & " - 0%"
             Case 1
                 pbLoadedConsumeablesTonerBK.Visible = True
                 pbLoadedConsumeablesTonerBK.Image = My.Resources.Toner_1
-                TonerM = GetString("str175") & " - 25%"
+                strToner = GetString("str175") & " - 25%"
             Case 2
                 pbLoadedConsumeablesTonerBK.Visible = True
                 pbLoadedConsumeablesTonerBK.Image = My.Resources.Toner_2
-                TonerM = GetString("str175") & " - 50%"
+                strToner = GetString("str175") & " - 50%"
             Case 3
                 pbLoadedConsumeablesTonerBK.Visible = True
                 pbLoadedConsumeablesTonerBK.Image = My.Resources.Toner_3
-                TonerM = GetString("str175") & " - 75%"
+                strToner = GetString("str175") & " - 75%"
             Case 4
                 pbLoadedConsumeablesTonerBK.Visible = True
                 pbLoadedConsumeablesTonerBK.Image = My.Resources.Toner_4
-                TonerM = GetString("str175") & " - 100%"
+                strToner = GetString("str175") & " - 100%"
             Case Else
                 pbLoadedConsumeablesTonerBK.Visible = False
                 pbLoadedConsumeablesTonerBK.Image = My.Resources.Toner_999
-                TonerM = ""
+                strToner = ""
         End Select
-        lblLoadedConsumeablesTonerBK.Text = TonerM
+        lblLoadedConsumeablesTonerBK.Text = strToner
         If ps.ErrorName = "" Or ps.ErrorName = "?" Then
             Dim strRI As String = lblLoadedConsumeablesRoll1.Text
             AddText(strRI, "     " & lblLoadedConsumeablesRoll2.Text)
@@ -155,18 +155,18 @@ Partial Public Class frmIxvoTix
         End If
         Dim ftPP As Font = New Font(tbRollInfo.Font.FontFamily, tbRollInfo.Font.Size)
         Dim grRI As Graphics = tbRollInfo.CreateGraphics()
-        Dim clientSize As Size
+        Dim layoutSize As Size
         Dim proposedSize As Size
         Dim strTemp As String
-        Dim Cliffs As Integer = CInt(tbRollInfo.ClientSize.Height / 2)
-        clientSize = New Size(tbRollInfo.ClientSize.Width, Integer.MaxValue)
-        proposedSize = TextRenderer.MeasureText(grRI, strRI, ftPP, clientSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
-        Cliffs = proposedSize.Height
+        Dim currentHeight As Integer = CInt(tbRollInfo.ClientSize.Height / 2)
+        layoutSize = New Size(tbRollInfo.ClientSize.Width, Integer.MaxValue)
+        proposedSize = TextRenderer.MeasureText(grRI, strRI, ftPP, layoutSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
+        currentHeight = proposedSize.Height
         strTemp = strRI & strNext
-        proposedSize = TextRenderer.MeasureText(grRI, strTemp, ftPP, clientSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
+        proposedSize = TextRenderer.MeasureText(grRI, strTemp, ftPP, layoutSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
         grRI.Dispose()
         ftPP.Dispose()
-        If proposedSize.Height > Cliffs Then
+        If proposedSize.Height > currentHeight Then
             strRI &= vbCrLf & strNext.TrimStart
         Else
             strRI = strTemp
@@ -175,7 +175,7 @@ Partial Public Class frmIxvoTix
     End Sub
     Private Sub SetRollText(ByVal strRollText As String, ByVal strRoll As String, ByVal RollMedia As String, ByVal RollRemain As Byte, ByVal lbl As Label, ByVal rl As Integer)
         TraceWriteLine("Enter SetRollText")
-        Dim lblRoll As String
+        Dim strRollWidth As String
         Dim rollVal As Double
         If strRoll = "-1" Then
             rollVal = -1
@@ -187,11 +187,11 @@ Partial Public Class frmIxvoTix
             Else
                 rollVal = Val(strRoll)
                 If rollVal = CInt(Val(strRoll)) Or strRoll.Trim = "8.5" Then
-                    lblRoll = strRoll & """"
+                    strRollWidth = strRoll & """"
                 Else
-                    lblRoll = Format$((rollVal * 25.4), "0") & "mm"
+                    strRollWidth = Format$((rollVal * 25.4), "0") & "mm"
                 End If
-                lbl.Text = strRollText & " - " & lblRoll & " " & RollMedia
+                lbl.Text = strRollText & " - " & strRollWidth & " " & RollMedia
             End If
         End If
         Select Case rl
@@ -342,10 +342,10 @@ Partial Public Class frmIxvoTix
         ShowFindForm(cboJobOwnerUser)
         TraceWriteLine("Leave btnJobOwnerUser_Click")
     End Sub
-    Private Sub btnJobOwnerJob_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJobOwnerDistFind.Click
-        TraceWriteLine("Enter btnJobOwnerJob_Click")
+    Private Sub btnJobOwnerDist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJobOwnerDistFind.Click
+        TraceWriteLine("Enter btnJobOwnerDist_Click")
         ShowFindForm(cboJobOwnerDist)
-        TraceWriteLine("Leave btnJobOwnerJob_Click")
+        TraceWriteLine("Leave btnJobOwnerDist_Click")
     End Sub
     Private Sub btnJobOwnerDesc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJobOwnerDescFind.Click
         TraceWriteLine("Enter btnJobOwnerDesc_Click")
@@ -428,11 +428,11 @@ Partial Public Class frmIxvoTix
     End Function
     Private Sub ShowChangeFormSize(ByVal mode As Integer)
         TraceWriteLine("Enter ShowChangeFormSize")
-        Dim FormX As frmChangeFormSize
+        Dim frmSize As frmChangeFormSize
         Dim csel As Integer
-        FormX = New frmChangeFormSize
+        frmSize = New frmChangeFormSize
         csel = cboPaperSize.SelectedIndex
-        With FormX
+        With frmSize
             .mode = mode
             .iName = cboPaperSize.SelectedItem
             .iShortEdge = DorrelorFormSize(csel).xval
@@ -449,8 +449,8 @@ Partial Public Class frmIxvoTix
                 End If
             End If
         End With
-        FormX.Dispose()
-        FormX = Nothing
+        frmSize.Dispose()
+        frmSize = Nothing
         TraceWriteLine("Leave ShowChangeFormSize")
     End Sub
     Private Sub cboJobOwnerUser_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboJobOwnerUser.SelectedIndexChanged

@@ -156,7 +156,7 @@ Partial Public Class frmIxvoTix
     Friend WithEvents lblColorAdjustment As System.Windows.Forms.Label
     Friend WithEvents lblBrightness As System.Windows.Forms.Label
     Friend WithEvents pbColorAdjustmentGR As System.Windows.Forms.PictureBox
-    Friend WithEvents bpBightness As System.Windows.Forms.PictureBox
+    Friend WithEvents pbBrightness As System.Windows.Forms.PictureBox
     Friend WithEvents pbColorAdjustmentBY As System.Windows.Forms.PictureBox
     ''' <summary>
     ''' TrackBar.Value is an Integer and likewise throws when set outside Minimum..Maximum.
