@@ -1,9 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Resources
-Imports system.Reflection
-
 Partial Public Class frmIxvoTix
     Inherits System.Windows.Forms.Form
 
@@ -158,7 +155,7 @@ Partial Public Class frmIxvoTix
         Dim layoutSize As Size
         Dim proposedSize As Size
         Dim strTemp As String
-        Dim currentHeight As Integer = CInt(tbRollInfo.ClientSize.Height / 2)
+        Dim currentHeight As Integer
         layoutSize = New Size(tbRollInfo.ClientSize.Width, Integer.MaxValue)
         proposedSize = TextRenderer.MeasureText(grRI, strRI, ftPP, layoutSize, TextFormatFlags.WordBreak Or TextFormatFlags.NoPadding)
         currentHeight = proposedSize.Height
@@ -382,8 +379,7 @@ Partial Public Class frmIxvoTix
     End Sub
     Private Sub btnInstallRequest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInstallRequest.Click
         TraceWriteLine("Enter btnInstallRequest_Click")
-        Dim iReturn As Integer
-        iReturn = InstallRequest(gkdInfo.dm.dmPublic.dmDeviceName, gkdInfo.dm.dmDorrelor.dorrelorIPAddress, gkdInfo.dm.dmDorrelor.dorrelorIPPort)
+        InstallRequest(gkdInfo.dm.dmPublic.dmDeviceName, gkdInfo.dm.dmDorrelor.dorrelorIPAddress, gkdInfo.dm.dmDorrelor.dorrelorIPPort)
         TraceWriteLine("Leave btnInstallRequest_Click")
     End Sub
     Private Sub chkStampEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkStampEnable.CheckedChanged
@@ -520,10 +516,6 @@ Partial Public Class frmIxvoTix
             Select Case m.Msg
                 Case &H400
                     MyBase.WndProc(m)
-                    Dim wP As Object
-                    Dim lP As Object
-                    lP = m.LParam
-                    wP = m.WParam
                     TraceWriteLine("Received WM_USER msg=" & m.Msg.ToString & " WParam=" & m.WParam.ToString & " LParam=" & m.LParam.ToString)
                     If m.WParam = 1 Then
                         FormOK()

@@ -220,10 +220,6 @@ Partial Public Class frmIxvoTix
     ''' True for any handler that fires while the controls are being built.
     ''' </summary>
     Private bFormLoading As Boolean = True
-    ''' <summary>
-    ''' This is the Win32 hit-test code for the client area, the value 1 returned from WM_NCHITTEST.
-    ''' </summary>
-    Private Const HTCLIENT As Integer = 1
 
     ''' <summary>
     ''' InitializeComponent creates every control declared above. Until it returns those fields are
