@@ -2,8 +2,6 @@ using System;
 using System.Windows.Forms;
 using System.Globalization;
 using System.Reflection;
-using System.Resources;
-using Microsoft.Win32;
 
 namespace WPD
 {
@@ -15,7 +13,7 @@ namespace WPD
             Application.EnableVisualStyles();
             Application.SetCompatibleTextRenderingDefault(false);
             
-            String lang_code = System.Globalization.CultureInfo.CurrentUICulture.Name;
+            String lang_code = CultureInfo.CurrentUICulture.Name;
             bool lang_support = false;
             foreach (string resource in Assembly.GetExecutingAssembly().GetManifestResourceNames())
             {
