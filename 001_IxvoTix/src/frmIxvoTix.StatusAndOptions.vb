@@ -517,9 +517,9 @@ Partial Public Class frmIxvoTix
                 Case &H400
                     MyBase.WndProc(m)
                     TraceWriteLine("Received WM_USER msg=" & m.Msg.ToString & " WParam=" & m.WParam.ToString & " LParam=" & m.LParam.ToString)
-                    If m.WParam = 1 Then
+                    If m.WParam = IDOK Then
                         FormOK()
-                    ElseIf m.WParam = 2 Then
+                    ElseIf m.WParam = IDCANCEL Then
                         FormCancel()
                     End If
                 Case Else
