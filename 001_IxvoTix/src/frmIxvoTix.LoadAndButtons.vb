@@ -69,7 +69,7 @@ Partial Public Class frmIxvoTix
             rbInvertOff.Text = GetString("str167")
         End If
 
-        If bColor Then  ' This is new
+        If bColor Then
             tabColorOptions.Text = GetString("str343")
             grpColorOptions.Text = GetString("str343")
             rbSimple.Text = GetString("str215")
@@ -288,7 +288,7 @@ Partial Public Class frmIxvoTix
                 gkdInfo.dm.dmDorrelor.dorrelorMirror = IIf(rbMirroringOff.Checked, 0, 1)          ' mirroring
                 ' This is saved from the radio state even on colour printers, where the invert
                 ' group is hidden.
-                gkdInfo.dm.dmDorrelor.dorrelorInvertColor = IIf(rbInvertOff.Checked, 0, 1)        ' invert colors - new
+                gkdInfo.dm.dmDorrelor.dorrelorInvertColor = IIf(rbInvertOff.Checked, 0, 1)        ' invert colors
 
                 If bColor Then
                     gkdInfo.dm.dmDorrelor.dorrelorColorType = IIf(rbSimple.Checked, 0, 1)
@@ -373,7 +373,7 @@ Partial Public Class frmIxvoTix
         Catch ex As Exception
             ' The exception is logged and swallowed. The form stays open and the device mode may
             ' be partly updated.
-            TraceWriteError("Error in ShowForm3", ex)
+            TraceWriteError("Error in FormOK", ex)
         End Try
         TraceWriteLine("Leave FormOK")
     End Sub
